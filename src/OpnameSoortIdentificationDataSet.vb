@@ -1,0 +1,2 @@
+Partial Class OpnameSoortIdentificationDataSet
+End Class

@@ -1,0 +1,11 @@
+Partial Class SoortIdentificationDataSet
+
+    Partial Class SynoniemDataTable
+
+    End Class
+
+    Partial Class SoortDataTable
+
+    End Class
+
+End Class
