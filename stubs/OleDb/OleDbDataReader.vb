@@ -1,0 +1,161 @@
+' Stand-in for the Windows-only OLE DB provider: the reader reads the rows that SQLite returns.
+Namespace System.Data.OleDb
+
+    Public Class OleDbDataReader
+        Inherits DbDataReader
+
+        Private ReadOnly _reader As SqliteDataReader
+
+        Friend Sub New(ByVal reader As SqliteDataReader)
+            _reader = reader
+        End Sub
+
+        Public Overrides ReadOnly Property Depth As Integer
+            Get
+                Return _reader.Depth
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property FieldCount As Integer
+            Get
+                Return _reader.FieldCount
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property HasRows As Boolean
+            Get
+                Return _reader.HasRows
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsClosed As Boolean
+            Get
+                Return _reader.IsClosed
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property RecordsAffected As Integer
+            Get
+                Return _reader.RecordsAffected
+            End Get
+        End Property
+
+        Default Public Overrides ReadOnly Property Item(ByVal ordinal As Integer) As Object
+            Get
+                Return GetValue(ordinal)
+            End Get
+        End Property
+
+        Default Public Overrides ReadOnly Property Item(ByVal name As String) As Object
+            Get
+                Return GetValue(GetOrdinal(name))
+            End Get
+        End Property
+
+        Public Overrides Function Read() As Boolean
+            Return _reader.Read()
+        End Function
+
+        Public Overrides Function NextResult() As Boolean
+            Return _reader.NextResult()
+        End Function
+
+        Public Overrides Sub Close()
+            _reader.Close()
+        End Sub
+
+        Public Overrides Function GetSchemaTable() As DataTable
+            Return _reader.GetSchemaTable()
+        End Function
+
+        Public Overrides Function GetName(ByVal ordinal As Integer) As String
+            Return _reader.GetName(ordinal)
+        End Function
+
+        Public Overrides Function GetOrdinal(ByVal name As String) As Integer
+            Return _reader.GetOrdinal(name)
+        End Function
+
+        Public Overrides Function GetDataTypeName(ByVal ordinal As Integer) As String
+            Return _reader.GetDataTypeName(ordinal)
+        End Function
+
+        Public Overrides Function GetFieldType(ByVal ordinal As Integer) As Type
+            Return _reader.GetFieldType(ordinal)
+        End Function
+
+        Public Overrides Function GetValue(ByVal ordinal As Integer) As Object
+            Return _reader.GetValue(ordinal)
+        End Function
+
+        Public Overrides Function GetValues(ByVal values As Object()) As Integer
+            Return _reader.GetValues(values)
+        End Function
+
+        Public Overrides Function IsDBNull(ByVal ordinal As Integer) As Boolean
+            Return _reader.IsDBNull(ordinal)
+        End Function
+
+        Public Overrides Function GetBoolean(ByVal ordinal As Integer) As Boolean
+            Return _reader.GetBoolean(ordinal)
+        End Function
+
+        Public Overrides Function GetByte(ByVal ordinal As Integer) As Byte
+            Return _reader.GetByte(ordinal)
+        End Function
+
+        Public Overrides Function GetBytes(ByVal ordinal As Integer, ByVal dataOffset As Long, ByVal buffer As Byte(), ByVal bufferOffset As Integer, ByVal length As Integer) As Long
+            Return _reader.GetBytes(ordinal, dataOffset, buffer, bufferOffset, length)
+        End Function
+
+        Public Overrides Function GetChar(ByVal ordinal As Integer) As Char
+            Return _reader.GetChar(ordinal)
+        End Function
+
+        Public Overrides Function GetChars(ByVal ordinal As Integer, ByVal dataOffset As Long, ByVal buffer As Char(), ByVal bufferOffset As Integer, ByVal length As Integer) As Long
+            Return _reader.GetChars(ordinal, dataOffset, buffer, bufferOffset, length)
+        End Function
+
+        Public Overrides Function GetDateTime(ByVal ordinal As Integer) As Date
+            Return _reader.GetDateTime(ordinal)
+        End Function
+
+        Public Overrides Function GetDecimal(ByVal ordinal As Integer) As Decimal
+            Return _reader.GetDecimal(ordinal)
+        End Function
+
+        Public Overrides Function GetDouble(ByVal ordinal As Integer) As Double
+            Return _reader.GetDouble(ordinal)
+        End Function
+
+        Public Overrides Function GetFloat(ByVal ordinal As Integer) As Single
+            Return _reader.GetFloat(ordinal)
+        End Function
+
+        Public Overrides Function GetGuid(ByVal ordinal As Integer) As Guid
+            Return _reader.GetGuid(ordinal)
+        End Function
+
+        Public Overrides Function GetInt16(ByVal ordinal As Integer) As Short
+            Return _reader.GetInt16(ordinal)
+        End Function
+
+        Public Overrides Function GetInt32(ByVal ordinal As Integer) As Integer
+            Return _reader.GetInt32(ordinal)
+        End Function
+
+        Public Overrides Function GetInt64(ByVal ordinal As Integer) As Long
+            Return _reader.GetInt64(ordinal)
+        End Function
+
+        Public Overrides Function GetString(ByVal ordinal As Integer) As String
+            Return _reader.GetString(ordinal)
+        End Function
+
+        Public Overrides Function GetEnumerator() As IEnumerator
+            Return New DbEnumerator(Me, closeReader:=False)
+        End Function
+
+    End Class
+
+End Namespace
