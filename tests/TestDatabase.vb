@@ -1,0 +1,39 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Makes a Bostypologie.mdb from the shipped schema in a new folder and points |DataDirectory| at it.
+''' </summary>
+Module TestDatabase
+
+    Public Const ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Bostypologie.mdb"
+
+    Public Function Create() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "bostyp-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.Create(Path.Combine(folder, "Bostypologie.mdb")).Dispose()
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        For Each statement As String In File.ReadAllText(Path.Combine(AppContext.BaseDirectory, "Bostypologie.sql")).Split(";"c)
+            If statement.Trim() <> "" Then Execute(statement)
+        Next
+        Return Path.Combine(folder, "Bostypologie.mdb")
+    End Function
+
+    ''' <summary>Runs one statement, each value bound to the next ? in the text.</summary>
+    Public Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Using connection As New OleDbConnection With {.ConnectionString = ConnectionString}
+            connection.Open()
+            Dim command As New OleDbCommand(sql, connection)
+            For Each value As Object In values
+                command.Parameters.Add(New OleDbParameter With {.Value = value})
+            Next
+            Return command.ExecuteNonQuery()
+        End Using
+    End Function
+
+    ''' <summary>Asserts that the typed table holds one row and hands the table on, to read row 0.</summary>
+    Public Function OneRow(Of TTable As DataTable)(ByVal table As TTable) As TTable
+        Assert.Equal(1, table.Rows.Count)
+        Return table
+    End Function
+
+End Module
