@@ -1,0 +1,85 @@
+''' <summary>Jobs 1 to 4: reference values, scales, species and typologies.</summary>
+Public Class IdentificationTests
+
+    Public Sub New()
+        TestDatabase.Create()
+        Execute("INSERT INTO tblSchaal (ID, Schaal) VALUES (?, ?)", 1, "Braun-Blanquet")
+        Execute("INSERT INTO tblSchaal (ID, Schaal) VALUES (?, ?)", 2, "Londo")
+        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 1, "1", 3.0, 1)
+        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 2, "2", 15.0, 1)
+        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 3, "r", 0.5, 2)
+        Execute("INSERT INTO tblSoort (SPECIES_NR, VALID_NR, SPECIESNAME, NAME) VALUES (?, ?, ?, ?)", 10, 10, "Quercus robur", "Zomereik")
+        Execute("INSERT INTO tblSoort (SPECIES_NR, VALID_NR, SPECIESNAME, NAME) VALUES (?, ?, ?, ?)", 11, 11, "Fagus sylvatica", "Beuk")
+        Execute("INSERT INTO tblSoortSynoniem (SYNONYM, SPECIES_NR) VALUES (?, ?)", "Quercus pedunculata", 10)
+        Execute("INSERT INTO cdeBostypologie (Code, Omschrijving) VALUES (?, ?)", "VL", "Vlaanderen")
+        Execute("INSERT INTO tblBostype (Code, Omschrijving, TypologieCode) VALUES (?, ?, ?)", "A1", "Eikenbos", "VL")
+        Execute("INSERT INTO tblReferentie (SPECIES_NR, TypologieCode, BostypeCode, KarBed, IndVal) VALUES (?, ?, ?, ?, ?)", 10, "VL", "A1", 0.8, 42.5)
+    End Sub
+
+    <Fact>
+    Public Sub GetReferentie_All_GivesTypologieAndBosTypeFromTheirCodes()
+        Dim row As ReferentieIdentificationDataSet.ReferentieRow = OneRow(New ReferentieIdentificationDataManager().GetReferentie_All().Referentie)(0)
+        Assert.Equal("10", row.SPECIES_NR)
+        Assert.Equal("VL", row.Typologie)
+        Assert.Equal("A1", row.Bostype)
+        Assert.Equal(42.5, row.IndVal)
+    End Sub
+
+    <Fact>
+    Public Sub GetSchaalWaarde_ByCoverCodeAndSchaalCode_FindsTheCodeInItsOwnScaleOnly()
+        Dim manager As New SchaalIdentificationDataManager
+        Dim found As SchaalIdentificationDataSet = manager.GetSchaalWaarde_ByCoverCodeAndSchaalCode("2", 1)
+        Assert.Equal(15.0, OneRow(found.SchaalWaarde)(0).PctWaarde)
+        found = manager.GetSchaalWaarde_ByCoverCodeAndSchaalCode("2", 2)
+        Assert.Empty(found.SchaalWaarde)
+    End Sub
+
+    <Fact>
+    Public Sub SchaalLookups_LeaveTheSharedAdaptersAsFound()
+        Dim manager As New SchaalIdentificationDataManager
+        Assert.Equal("Londo", OneRow(manager.GetSchaal_BySchaalID(2).Schaal)(0).Schaal)
+        Dim byName As SchaalIdentificationDataSet = manager.GetSchaalID_BySchaal("Braun-Blanquet")
+        Assert.Equal(1, OneRow(byName.Schaal)(0).ID)
+        Assert.Equal(2, manager.GetSchaal_All().Schaal.Count)
+        Assert.Equal(3, manager.GetSchaalWaarde_All().SchaalWaarde.Count)
+        Dim byScale As SchaalIdentificationDataSet = manager.GetSchaalWaarde_BySchaalCode(2)
+        Assert.Equal("r", OneRow(byScale.SchaalWaarde)(0).Code)
+        Dim byCode As SchaalIdentificationDataSet = manager.GetSchaalWaarde_ByCoverCodeAndSchaalCode("1", 1)
+        Assert.Equal(3.0, OneRow(byCode.SchaalWaarde)(0).PctWaarde)
+        byScale = manager.GetSchaalWaarde_BySchaalCode(1)
+        Assert.Equal(2, byScale.SchaalWaarde.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GetSynoniem_BySpeciesNameLat_FindsTheValidSpecies()
+        Dim manager As New SoortIdentificationDataManager
+        Dim row As SoortIdentificationDataSet.SynoniemRow = OneRow(manager.GetSynoniem_BySpeciesNameLat("Quercus pedunculata").Synoniem)(0)
+        Assert.Equal(10, row.SPECIES_NR)
+        Assert.Equal("Quercus robur", row.SPECIESNAME)
+        Assert.Empty(manager.GetSynoniem_BySpeciesNameLat("Quercus robur").Synoniem)
+    End Sub
+
+    <Fact>
+    Public Sub GetSoort_All_AfterFilteredLookups_GivesEverySpeciesAndOneImportPlaceholder()
+        Dim manager As New SoortIdentificationDataManager
+        Assert.Equal("Beuk", OneRow(manager.GetSoort_BySpeciesNr(11).Soort)(0).NAME)
+        Assert.Equal(10, OneRow(manager.GetSoort_BySpeciesNameLat("Quercus robur").Soort)(0).SPECIES_NR)
+        Assert.Equal(11, OneRow(manager.GetSoort_BySpeciesNameNL("Beuk").Soort)(0).SPECIES_NR)
+        Dim all As SoortIdentificationDataSet = manager.GetSoort_All()
+        Assert.Equal(2, all.Soort.Count)
+        Assert.Equal(3, all.SoortImport.Count)
+        Assert.Single(all.SoortImport.Select("SPECIES_NR = -1"))
+    End Sub
+
+    <Fact>
+    Public Sub GetBosTypeAndGetBosTypologie_EachFillTheirOwnTableOnly()
+        Dim manager As New TypologieIdentificationDataManager
+        Dim types As TypologieIdentificationDataSet = manager.GetBosType_All()
+        Assert.Equal("Eikenbos", types.Bostype.FindByCodeTypologieCode("A1", "VL").Omschrijving)
+        Assert.Empty(types.Bostypologie)
+        Dim typologies As TypologieIdentificationDataSet = manager.GetBosTypologie_All()
+        Assert.Equal("Vlaanderen", typologies.Bostypologie.FindByCode("VL").Omschrijving)
+        Assert.Empty(typologies.Bostype)
+    End Sub
+
+End Class
