@@ -1,15 +1,11 @@
 ''' <summary>Jobs 1 to 4: reference values, scales, species and typologies.</summary>
 Public Class IdentificationTests
 
+    Private ReadOnly _database As String
+
     Public Sub New()
-        TestDatabase.Create()
-        Execute("INSERT INTO tblSchaal (ID, Schaal) VALUES (?, ?)", 1, "Braun-Blanquet")
-        Execute("INSERT INTO tblSchaal (ID, Schaal) VALUES (?, ?)", 2, "Londo")
-        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 1, "1", 3.0, 1)
-        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 2, "2", 15.0, 1)
-        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 3, "r", 0.5, 2)
-        Execute("INSERT INTO tblSoort (SPECIES_NR, VALID_NR, SPECIESNAME, NAME) VALUES (?, ?, ?, ?)", 10, 10, "Quercus robur", "Zomereik")
-        Execute("INSERT INTO tblSoort (SPECIES_NR, VALID_NR, SPECIESNAME, NAME) VALUES (?, ?, ?, ?)", 11, 11, "Fagus sylvatica", "Beuk")
+        _database = TestDatabase.Create()
+        AddScalesAndSpecies()
         Execute("INSERT INTO tblSoortSynoniem (SYNONYM, SPECIES_NR) VALUES (?, ?)", "Quercus pedunculata", 10)
         Execute("INSERT INTO cdeBostypologie (Code, Omschrijving) VALUES (?, ?)", "VL", "Vlaanderen")
         Execute("INSERT INTO tblBostype (Code, Omschrijving, TypologieCode) VALUES (?, ?, ?)", "A1", "Eikenbos", "VL")
@@ -30,7 +26,7 @@ Public Class IdentificationTests
         Dim manager As New SchaalIdentificationDataManager
         Dim found As SchaalIdentificationDataSet = manager.GetSchaalWaarde_ByCoverCodeAndSchaalCode("2", 1)
         Assert.Equal(15.0, OneRow(found.SchaalWaarde)(0).PctWaarde)
-        found = manager.GetSchaalWaarde_ByCoverCodeAndSchaalCode("2", 2)
+        found = manager.GetSchaalWaarde_ByCoverCodeAndSchaalCode("1", 2)
         Assert.Empty(found.SchaalWaarde)
     End Sub
 
@@ -43,7 +39,7 @@ Public Class IdentificationTests
         Assert.Equal(2, manager.GetSchaal_All().Schaal.Count)
         Assert.Equal(3, manager.GetSchaalWaarde_All().SchaalWaarde.Count)
         Dim byScale As SchaalIdentificationDataSet = manager.GetSchaalWaarde_BySchaalCode(2)
-        Assert.Equal("r", OneRow(byScale.SchaalWaarde)(0).Code)
+        Assert.Equal(20.0, OneRow(byScale.SchaalWaarde)(0).PctWaarde)
         Dim byCode As SchaalIdentificationDataSet = manager.GetSchaalWaarde_ByCoverCodeAndSchaalCode("1", 1)
         Assert.Equal(3.0, OneRow(byCode.SchaalWaarde)(0).PctWaarde)
         byScale = manager.GetSchaalWaarde_BySchaalCode(1)
@@ -72,8 +68,10 @@ Public Class IdentificationTests
     End Sub
 
     <Fact>
-    Public Sub GetBosTypeAndGetBosTypologie_EachFillTheirOwnTableOnly()
+    Public Sub GetBosTypeAndGetBosTypologie_EachFillTheirOwnTableOnly_FromTheDatabaseTheCallerNames()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Path.GetTempPath())
         Dim manager As New TypologieIdentificationDataManager
+        manager.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _database & ";Persist Security Info=True"
         Dim types As TypologieIdentificationDataSet = manager.GetBosType_All()
         Assert.Equal("Eikenbos", types.Bostype.FindByCodeTypologieCode("A1", "VL").Omschrijving)
         Assert.Empty(types.Bostypologie)

@@ -3,7 +3,7 @@ Public Class ResultTests
 
     Public Sub New()
         TestDatabase.Create()
-        Execute("INSERT INTO tblSchaal (ID, Schaal) VALUES (?, ?)", 1, "Braun-Blanquet")
+        AddScalesAndSpecies()
         Execute("INSERT INTO tblOpname_Meta (RELIEVE_NR, Description, SchaalID, RELIEVE_CDE, RELIEVE_DTE) VALUES (?, ?, ?, ?, ?)", 5, "Zoniën", 1, "P5", #5/1/2026#)
         Execute("INSERT INTO tblOpname_Meta (RELIEVE_NR, Description, SchaalID, RELIEVE_CDE, RELIEVE_DTE) VALUES (?, ?, ?, ?, ?)", 6, "Meerdaal", 1, "P6", #6/1/2026#)
         Execute("INSERT INTO cdeBostypologie (Code, Omschrijving) VALUES (?, ?)", "VL", "Vlaanderen")

@@ -18,6 +18,17 @@ Module TestDatabase
         Return Path.Combine(folder, "Bostypologie.mdb")
     End Function
 
+    ''' <summary>Two scales, where cover code 2 stands for 15% and 20%, and two species.</summary>
+    Public Sub AddScalesAndSpecies()
+        Execute("INSERT INTO tblSchaal (ID, Schaal) VALUES (?, ?)", 1, "Braun-Blanquet")
+        Execute("INSERT INTO tblSchaal (ID, Schaal) VALUES (?, ?)", 2, "Londo")
+        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 1, "1", 3.0, 1)
+        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 2, "2", 15.0, 1)
+        Execute("INSERT INTO tblSchaalWaarde (ID, Code, PctWaarde, SchaalCode) VALUES (?, ?, ?, ?)", 3, "2", 20.0, 2)
+        Execute("INSERT INTO tblSoort (SPECIES_NR, VALID_NR, SPECIESNAME, NAME) VALUES (?, ?, ?, ?)", 10, 10, "Quercus robur", "Zomereik")
+        Execute("INSERT INTO tblSoort (SPECIES_NR, VALID_NR, SPECIESNAME, NAME) VALUES (?, ?, ?, ?)", 11, 11, "Fagus sylvatica", "Beuk")
+    End Sub
+
     ''' <summary>Runs one statement, each value bound to the next ? in the text.</summary>
     Public Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         Using connection As New OleDbConnection With {.ConnectionString = ConnectionString}
