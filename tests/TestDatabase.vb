@@ -30,16 +30,16 @@ Module TestDatabase
     End Sub
 
     ''' <summary>Runs one statement, each value bound to the next ? in the text.</summary>
-    Public Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+    Public Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
         Using connection As New OleDbConnection With {.ConnectionString = ConnectionString}
             connection.Open()
             Dim command As New OleDbCommand(sql, connection)
             For Each value As Object In values
                 command.Parameters.Add(New OleDbParameter With {.Value = value})
             Next
-            Return command.ExecuteNonQuery()
+            command.ExecuteNonQuery()
         End Using
-    End Function
+    End Sub
 
     ''' <summary>Asserts that the typed table holds one row and hands the table on, to read row 0.</summary>
     Public Function OneRow(Of TTable As DataTable)(ByVal table As TTable) As TTable
