@@ -59,13 +59,16 @@ Partial Public Class OpnameSoortIdentificationDataManager
         Me.OleDbdaOpnameView.SelectCommand.Parameters.Add(selectWhereParam)
         ' provide the value for the WHERE clause
         Me.OleDbdaOpnameView.SelectCommand.Parameters("@RELIEVE_CDE").Value = pRelieveCode
-        ' execute the select
-        Me.OleDbdaOpnameView.Fill(results.OpnameView)
-        ' reset the select command
-        Me.OleDbdaOpnameView.SelectCommand.CommandText = vTempString
-        ' OleDbCommand1 has no parameters from the designer, so clearing them restores its
-        ' original state.
-        Me.OleDbdaOpnameView.SelectCommand.Parameters.Clear()
+        Try
+            ' execute the select
+            Me.OleDbdaOpnameView.Fill(results.OpnameView)
+        Finally
+            ' reset the select command
+            Me.OleDbdaOpnameView.SelectCommand.CommandText = vTempString
+            ' OleDbCommand1 has no parameters from the designer, so clearing them restores its
+            ' original state.
+            Me.OleDbdaOpnameView.SelectCommand.Parameters.Clear()
+        End Try
 
         Return results
 
@@ -141,11 +144,14 @@ Partial Public Class OpnameSoortIdentificationDataManager
         ' provide the value for the WHERE clause
         Me.OleDbdaOpname.SelectCommand.Parameters("@RELIEVE_CDE").Value = pRelieveCode
 
-        ' execute the select
-        Me.OleDbdaOpname.Fill(vResults.Opname)
-        ' reset the select command
-        Me.OleDbdaOpname.SelectCommand.CommandText = cOpnameSelectStatement
-        Me.OleDbdaOpname.SelectCommand.Parameters.Clear()
+        Try
+            ' execute the select
+            Me.OleDbdaOpname.Fill(vResults.Opname)
+        Finally
+            ' reset the select command
+            Me.OleDbdaOpname.SelectCommand.CommandText = cOpnameSelectStatement
+            Me.OleDbdaOpname.SelectCommand.Parameters.Clear()
+        End Try
 
         Return vResults.Opname
 

@@ -179,6 +179,7 @@ Partial Public Class OpnameSoortMaintenanceUpdateDataManager
             Throw ex
         Finally
             OleDbdaOpname.SelectCommand.CommandText = locOriginalCommand
+            OleDbdaOpname.SelectCommand.Parameters.Clear()
             OleDbdaOpname.SelectCommand.Parameters.Add(New OleDbParameter("@RELIEVE_NR", _
                             OleDbType.BigInt, 10, _
                             "RELIEVE_NR"))

@@ -104,11 +104,14 @@ Public Class SchaalIdentificationDataManager
         Me.OleDbdaSchaal.SelectCommand.Parameters.Add(New OleDbParameter("@Schaal", OleDbType.Variant, 255, "Schaal"))
         Me.OleDbdaSchaal.SelectCommand.Parameters("@Schaal").Value = pSchaal
 
-        Me.OleDbdaSchaal.Fill(dsSchaalIdentification.Schaal)
-        If Me.OleDbdaSchaal.SelectCommand.Parameters.Count > 0 Then
-            Me.OleDbdaSchaal.SelectCommand.Parameters.RemoveAt(0)
-        End If
-        Me.OleDbdaSchaal.SelectCommand.CommandText = cSchaalSelectString
+        Try
+            Me.OleDbdaSchaal.Fill(dsSchaalIdentification.Schaal)
+        Finally
+            If Me.OleDbdaSchaal.SelectCommand.Parameters.Count > 0 Then
+                Me.OleDbdaSchaal.SelectCommand.Parameters.RemoveAt(0)
+            End If
+            Me.OleDbdaSchaal.SelectCommand.CommandText = cSchaalSelectString
+        End Try
 
 
         Return dsSchaalIdentification

@@ -44,6 +44,8 @@ Public Class IdentificationTests
         Assert.Equal(3.0, OneRow(byCode.SchaalWaarde)(0).PctWaarde)
         byScale = manager.GetSchaalWaarde_BySchaalCode(1)
         Assert.Equal(2, byScale.SchaalWaarde.Count)
+        FailsWithoutDatabase(Function() manager.GetSchaalID_BySchaal("Londo"))
+        Assert.Equal(2, manager.GetSchaal_All().Schaal.Count)
     End Sub
 
     <Fact>

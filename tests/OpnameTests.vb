@@ -35,6 +35,15 @@ Public Class OpnameTests
     End Sub
 
     <Fact>
+    Public Sub FilteredLookups_ThatFailWithoutTheDatabase_LeaveTheSharedAdaptersUnfiltered()
+        Dim manager As New OpnameSoortIdentificationDataManager
+        FailsWithoutDatabase(Function() manager.GetOpnameView_ByRelieveCDE("P6"))
+        Assert.Equal(3, manager.GetOpnameView_All().OpnameView.Count)
+        FailsWithoutDatabase(Function() manager.FindInOpnameMeta_ExistingRelieveCode("P5"))
+        Assert.Equal(2, manager.GetOpnameMeta_All().Opname.Count)
+    End Sub
+
+    <Fact>
     Public Sub UpdateOpnameSoortDataSet_All_StoresANewPlotAndItsSpeciesUnderTheNumberTheDatabaseAssigns()
         Dim data As New OpnameSoortMaintenanceDataSet
         Dim plot As OpnameSoortMaintenanceDataSet.Opname_MetaRow = data.Opname_Meta.AddOpname_MetaRow("Hallerbos", 1, "P7", #7/1/2026#)

@@ -41,6 +41,17 @@ Module TestDatabase
         End Using
     End Sub
 
+    ''' <summary>Asserts that the lookup fails while the database file is missing, then brings the file back.</summary>
+    Public Sub FailsWithoutDatabase(ByVal lookup As Func(Of Object))
+        Dim folder As Object = AppDomain.CurrentDomain.GetData("DataDirectory")
+        AppDomain.CurrentDomain.SetData("DataDirectory", Path.Combine(CStr(folder), "missing"))
+        Try
+            Assert.ThrowsAny(Of Exception)(lookup)
+        Finally
+            AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        End Try
+    End Sub
+
     ''' <summary>Asserts that the typed table holds one row and hands the table on, to read row 0.</summary>
     Public Function OneRow(Of TTable As DataTable)(ByVal table As TTable) As TTable
         Assert.Equal(1, table.Rows.Count)
