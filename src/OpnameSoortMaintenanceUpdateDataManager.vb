@@ -51,7 +51,7 @@ Partial Public Class OpnameSoortMaintenanceUpdateDataManager
         Finally
             OleDbdaOpnameSoort.SelectCommand.CommandText = locCommand
             OleDbdaOpnameSoort.SelectCommand.Parameters.Add(New OleDbParameter("@RELIEVE_NR", _
-                            OleDbType.BigInt, 10, _
+                            OleDbType.Integer, 10, _
                             "RELIEVE_NR"))
         End Try
 
@@ -89,7 +89,7 @@ Partial Public Class OpnameSoortMaintenanceUpdateDataManager
             ' matches this second ?.
             OleDbdaOpnameSoort.SelectCommand.CommandText = OleDbdaOpnameSoort.SelectCommand.CommandText & " AND SPECIES_NR=?"
             OleDbdaOpnameSoort.SelectCommand.Parameters.Add(New OleDbParameter("@SPECIES_NR", _
-                            OleDbType.BigInt, 10, _
+                            OleDbType.Integer, 10, _
                             "SPECIES_NR"))
 
             OleDbdaOpnameSoort.SelectCommand.Parameters(0).Value = pRelieveNr
@@ -140,7 +140,7 @@ Partial Public Class OpnameSoortMaintenanceUpdateDataManager
             ' GetOpnameMeta_ByRelieveNr and GetOpname_ByRelieveNr rely on.
             OleDbdaOpname.SelectCommand.CommandText = locCommand
             OleDbdaOpname.SelectCommand.Parameters.Add(New OleDbParameter("@RELIEVE_NR", _
-                            OleDbType.BigInt, 10, _
+                            OleDbType.Integer, 10, _
                             "RELIEVE_NR"))
         End Try
 
@@ -181,7 +181,7 @@ Partial Public Class OpnameSoortMaintenanceUpdateDataManager
             OleDbdaOpname.SelectCommand.CommandText = locOriginalCommand
             OleDbdaOpname.SelectCommand.Parameters.Clear()
             OleDbdaOpname.SelectCommand.Parameters.Add(New OleDbParameter("@RELIEVE_NR", _
-                            OleDbType.BigInt, 10, _
+                            OleDbType.Integer, 10, _
                             "RELIEVE_NR"))
         End Try
 

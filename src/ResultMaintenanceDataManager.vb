@@ -209,7 +209,7 @@ Public Class ResultMaintenanceDataManager
         OleDbdaResultaatInfo.SelectCommand = New OleDbCommand(SelectCommand & " WHERE OpnameID=? AND BostypologieCode=?", OleDbConnection1)
         Try
             If OleDbdaResultaatInfo.SelectCommand.Parameters.Count = 0 Then
-                OleDbdaResultaatInfo.SelectCommand.Parameters.Add(New OleDbParameter("@OpnameID", OleDbType.BigInt, 10, "OpnameID"))
+                OleDbdaResultaatInfo.SelectCommand.Parameters.Add(New OleDbParameter("@OpnameID", OleDbType.Integer, 10, "OpnameID"))
                 OleDbdaResultaatInfo.SelectCommand.Parameters.Add(New OleDbParameter("@BostypologieCode", OleDbType.LongVarWChar, 10, "BostypologieCode"))
             End If
             OleDbdaResultaatInfo.SelectCommand.Parameters(0).Value = pOpnameId

@@ -43,7 +43,7 @@ Public Class SoortIdentificationDataManager
             Me.OleDbdaSoort.SelectCommand.CommandText = Me.OleDbdaSoort.SelectCommand.CommandText & " WHERE SPECIES_NR=?"
             ' OLE DB binds parameters by position to the question mark, not by name. This must be
             ' the command's only parameter for index 0 to hold.
-            Me.OleDbdaSoort.SelectCommand.Parameters.Add(New OleDbParameter("@SPECIES_NR", OleDbType.BigInt, 10, "SPECIES_NR"))
+            Me.OleDbdaSoort.SelectCommand.Parameters.Add(New OleDbParameter("@SPECIES_NR", OleDbType.Integer, 10, "SPECIES_NR"))
             Me.OleDbdaSoort.SelectCommand.Parameters(0).Value = pSpeciesNr
             Me.OleDbdaSoort.Fill(dsSoortIdentification.Soort)
         Catch excep As Exception
