@@ -4,7 +4,7 @@ Partial Public Class OpnameSoortIdentificationDataManager
     ''' The text FindInOpnameMeta_ExistingRelieveCode puts back into OleDbdaOpname after it appends
     ''' its WHERE clause.
     ''' </summary>
-    Const cOpnameSelectStatement As String = "SELECT  RELIEVE_NR, Description, SchaalID, RELIEVE_CDE, RELIEVE_DTE  FROM tblOpname_Meta"
+    Const cOpnameSelectStatement As String = "SELECT DISTINCT RELIEVE_NR, Description, SchaalID, RELIEVE_CDE, RELIEVE_DTE  FROM tblOpname_Meta"
 
 #Region " Properties "
 

@@ -41,7 +41,7 @@ Partial Public Class OpnameSoortMaintenanceUpdateDataManager
         ' Saved so the Finally block can restore the filtered query whatever happens.
         locCommand = OleDbdaOpnameSoort.SelectCommand.CommandText
         Try
-            If InStr(OleDbdaOpname.SelectCommand.CommandText, "WHERE") > 0 Then
+            If InStr(OleDbdaOpnameSoort.SelectCommand.CommandText, "WHERE") > 0 Then
                 OleDbdaOpnameSoort.SelectCommand.Parameters.RemoveAt(0)
                 OleDbdaOpnameSoort.SelectCommand.CommandText = Microsoft.VisualBasic.Left(OleDbdaOpnameSoort.SelectCommand.CommandText, InStr(OleDbdaOpnameSoort.SelectCommand.CommandText, "WHERE") - 1)
             End If

@@ -188,7 +188,7 @@ Public Module lvFlexiCon
         ''' such as a SELECT. Read ReaderGeldig to tell the two cases apart.
         ''' </summary>
         Private Function DoeExecNonQuery(ByVal QueryString As String) As Integer Implements IFlexiConn.DoeExecNonQuery
-            Dim cmd As IDbCommand
+            Dim cmd As IDbCommand = Nothing
             Dim iNumAffected As Integer
 
             Try
@@ -216,6 +216,8 @@ Public Module lvFlexiCon
             Catch ex As Exception
                 drGeldig = False
                 Return -1
+            Finally
+                If cmd IsNot Nothing Then cmd.Dispose()
             End Try
 
         End Function
