@@ -172,7 +172,8 @@ Partial Public Class OpnameSoortMaintenanceUpdateDataManager
             OleDbdaOpname.SelectCommand.Parameters(0).Value = pRelieveCode
             OleDbdaOpname.Fill(locDataSet.Opname_Meta)
 
-            ' Removed here so the Finally block leaves exactly one parameter.
+            ' The code parameter goes here; Finally also clears it when the fill fails, then puts back
+            ' the one RELIEVE_NR parameter.
             OleDbdaOpname.SelectCommand.Parameters.RemoveAt(0)
 
         Catch ex As Exception
