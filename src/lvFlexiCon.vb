@@ -195,20 +195,20 @@ Public Module lvFlexiCon
                 Select Case MijnType
                     Case ConnectieTypes.ViaDSN
                         cmd = New OdbcCommand
-                        CType(cmd, OdbcCommand).CommandText = QueryString
-                        CType(cmd, OdbcCommand).Connection = DSNConn
+                        cmd.CommandText = QueryString
+                        cmd.Connection = DSNConn
                         iNumAffected = cmd.ExecuteNonQuery()
                         drGeldig = True
                     Case ConnectieTypes.SqlClientDirect
                         cmd = New SqlCommand
-                        CType(cmd, SqlCommand).CommandText = QueryString
-                        CType(cmd, SqlCommand).Connection = SqlClientConn
+                        cmd.CommandText = QueryString
+                        cmd.Connection = SqlClientConn
                         iNumAffected = cmd.ExecuteNonQuery()
                         drGeldig = True
                     Case ConnectieTypes.ViaOledb
                         cmd = New OleDbCommand
-                        CType(cmd, OleDbCommand).CommandText = QueryString
-                        CType(cmd, OleDbCommand).Connection = OledbConn
+                        cmd.CommandText = QueryString
+                        cmd.Connection = OledbConn
                         iNumAffected = cmd.ExecuteNonQuery()
                         drGeldig = True
                 End Select
