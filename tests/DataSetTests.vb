@@ -1,4 +1,4 @@
-''' <summary>Job 10: the typed sets for import errors and the log.</summary>
+''' <summary>The typed sets for import errors and the log.</summary>
 Public Class DataSetTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Job 9: lvFlexiCon's Connectie of each kind, used through IFlexiConn.</summary>
+''' <summary>lvFlexiCon's Connectie of each kind, used through IFlexiConn.</summary>
 Public Class FlexiConnTests
 
     ''' <summary>Creates a table, inserts two rows and reads them back.</summary>

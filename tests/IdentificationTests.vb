@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 to 4: reference values, scales, species and typologies.</summary>
+''' <summary>Reference values, scales, species and typologies.</summary>
 Public Class IdentificationTests
 
     Private ReadOnly _database As String

@@ -1,4 +1,4 @@
-''' <summary>Jobs 5 and 6: reading and maintaining plots with their species.</summary>
+''' <summary>Reading and maintaining plots with their species.</summary>
 Public Class OpnameTests
 
     Public Sub New()

@@ -1,4 +1,4 @@
-''' <summary>Jobs 7 and 8: reading and maintaining analysis results.</summary>
+''' <summary>Reading and maintaining analysis results.</summary>
 Public Class ResultTests
 
     Public Sub New()
