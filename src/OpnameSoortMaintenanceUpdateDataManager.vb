@@ -127,8 +127,7 @@ Partial Public Class OpnameSoortMaintenanceUpdateDataManager
                 ' The ? goes away with the WHERE clause, so its parameter must go too, or Fill
                 ' would pass an extra value.
                 OleDbdaOpname.SelectCommand.Parameters.RemoveAt(0)
-                ' InStr is 1-based: with WHERE starting at character 60, Left keeps 59 characters,
-                ' which is the query up to the filter.
+                ' InStr is 1-based, so Left keeps the query up to the filter.
                 OleDbdaOpname.SelectCommand.CommandText = Microsoft.VisualBasic.Left(OleDbdaOpname.SelectCommand.CommandText, InStr(OleDbdaOpname.SelectCommand.CommandText, "WHERE") - 1)
             End If
 

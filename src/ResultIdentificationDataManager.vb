@@ -19,8 +19,7 @@ Public Class ResultIdentificationDataManager
         Try
             tmpSelect = Me.OleDbdaResultaat.SelectCommand.CommandText
             ' The stored query filters on ResultaatID. Cut the text just before the first
-            ' uppercase WHERE (the search is case-sensitive) so all rows come back. InStr is
-            ' 1-based, so WHERE at position 40 keeps 39 characters.
+            ' uppercase WHERE (the search is case-sensitive) so all rows come back.
             If InStr(Me.OleDbdaResultaat.SelectCommand.CommandText, "WHERE", CompareMethod.Binary) > 0 Then
                 ' remove parameter and WHERE clause
                 Me.OleDbdaResultaat.SelectCommand.Parameters.RemoveAt(0)
